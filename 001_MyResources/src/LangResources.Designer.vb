@@ -5,12 +5,13 @@ Namespace My.Resources
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0")> _
-    Public Class LangResources
+    Partial Public Class LangResources
 
         Private Shared resourceMan As Global.System.Resources.ResourceManager
 
         Private Shared resourceCulture As Global.System.Globalization.CultureInfo
 
+        <Global.System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance", "CA1811:AvoidUncalledPrivateCode")> _
         Friend Sub New()
             MyBase.New()
         End Sub
