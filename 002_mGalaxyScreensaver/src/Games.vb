@@ -1,0 +1,5 @@
+Public Class Games
+    Public description As String
+    Public filename As String
+    Public extension As String
+End Class
