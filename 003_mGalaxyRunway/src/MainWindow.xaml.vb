@@ -60,7 +60,7 @@ Public Class MainWindow
     Public Sub writekeys()
         Dim ligne As String = ""
         Using writer As New StreamWriter(writingPath & "mg_keys.ini")
-            For Each val In keyList
+            For Each val As KeyValuePair(Of String, keySet) In keyList
                 ' Joining an enum with & writes its numeric value, not its name. loadKeys relies
                 ' on that number for CInt.
                 ligne = val.Value.item.Name & "=" & val.Value.code
