@@ -21,7 +21,7 @@ Public Class MainWindow
     Private initPadState As State
 
     ' Base vars
-    Private initState As Integer
+    Private initState As UInt32
     Private alreadyExited As Boolean
     Private writingPath As String = System.AppDomain.CurrentDomain.BaseDirectory & "Data\"
 
@@ -257,6 +257,12 @@ Public Class MainWindow
             gameList.Add(New Games() With {.description = xn.Attributes("Description").Value, .filename = xn.Attributes("Filename").Value, .extension = xn.Attributes("Extension").Value})
         Next
 
+        ' no games to screensave so shutdown.
+        If gameList.Count = 0 Then
+            Application.Current.Shutdown()
+            Exit Sub
+        End If
+
         Dim thisSys As New Systems
 
         If systemDB.ContainsKey(screenSelect) Then
@@ -368,11 +374,13 @@ Public Class MainWindow
     Public Sub displayStart(pos As Integer)
         PrevGameTB.Text = gameList(pos).description
         Image1.Source = loadImage(snapDir & "\" & gameList(pos).filename & ".png")
-        ' The last game has no successor, so the next-game text and image keep their previous
-        ' contents.
+        ' The last game has no successor, so the next-game text and image are cleared.
         If pos < dataLength Then
             NextGameTB.Text = gameList(pos + 1).description
             Image2.Source = loadImage(snapDir & "\" & gameList(pos + 1).filename & ".png")
+        Else
+            NextGameTB.Text = ""
+            Image2.Source = Nothing
         End If
         ' From here, at 1 s the mask fades out over 1 s, and at 9 s it fades back in over 1 s. At
         ' 10 s displayQuit launches the next game, once the mask is opaque again.
@@ -436,7 +444,7 @@ Public Class MainWindow
         End If
     End Sub
 
-    Public Function lastAction() As Integer
+    Public Function lastAction() As UInt32
 
         ' check to see if mouse move or key pressed
         Dim inputInfo As New LASTINPUTINFO()
